@@ -34,6 +34,12 @@ Partial Public Class ProducerEditForm
 
     Private Sub CancelBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
+        Me.Close()
+
+        Dim producerForm As New ProducerForm
+
+        producerForm.Show()
+
     End Sub
 
     Private Sub PepSecNameLabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -99,7 +99,7 @@ Partial Class SoftwareEditForm
         '
         'lblCopyright
         '
-        Me.lblCopyright.AutoSize = True
+        Me.lblCopyright.AutoSize = False
         Me.lblCopyright.Location = New System.Drawing.Point(49, 215)
         Me.lblCopyright.Name = "label6"
         Me.lblCopyright.Size = New System.Drawing.Size(62, 13)
@@ -108,7 +108,7 @@ Partial Class SoftwareEditForm
         '
         'lblName
         '
-        Me.lblName.AutoSize = True
+        Me.lblName.AutoSize = False
         Me.lblName.Location = New System.Drawing.Point(49, 143)
         Me.lblName.Name = "label5"
         Me.lblName.Size = New System.Drawing.Size(67, 13)
@@ -117,7 +117,7 @@ Partial Class SoftwareEditForm
         '
         'lblCompany
         '
-        Me.lblCompany.AutoSize = True
+        Me.lblCompany.AutoSize = False
         Me.lblCompany.Location = New System.Drawing.Point(49, 178)
         Me.lblCompany.Name = "label4"
         Me.lblCompany.Size = New System.Drawing.Size(64, 13)
@@ -126,7 +126,7 @@ Partial Class SoftwareEditForm
         '
         'lblVersion
         '
-        Me.lblVersion.AutoSize = True
+        Me.lblVersion.AutoSize = False
         Me.lblVersion.Location = New System.Drawing.Point(49, 108)
         Me.lblVersion.Name = "label3"
         Me.lblVersion.Size = New System.Drawing.Size(69, 13)
@@ -135,7 +135,7 @@ Partial Class SoftwareEditForm
         '
         'lblTitle
         '
-        Me.lblTitle.AutoSize = True
+        Me.lblTitle.AutoSize = False
         Me.lblTitle.Location = New System.Drawing.Point(49, 73)
         Me.lblTitle.Name = "label2"
         Me.lblTitle.Size = New System.Drawing.Size(67, 13)
@@ -144,7 +144,7 @@ Partial Class SoftwareEditForm
         '
         'lblSite
         '
-        Me.lblSite.AutoSize = True
+        Me.lblSite.AutoSize = False
         Me.lblSite.Location = New System.Drawing.Point(49, 38)
         Me.lblSite.Name = "label1"
         Me.lblSite.Size = New System.Drawing.Size(87, 13)

@@ -11,8 +11,8 @@ Partial Public Class SoftwareEditForm
 
   End Sub
 
-  'Cancel button click  
-  Private Sub btnCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+  'Cancel and OK button click
+  Private Sub btnCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCancel.Click, btnOK.Click
     Me.Close()
     Dim form As Form = New SoftwareForm()
     form.Show()
