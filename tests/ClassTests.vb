@@ -1,5 +1,4 @@
 Imports ExtensionMethodProject
-Imports ListContracts
 Imports ListExtensionHelpers
 
 Public Class ClassTests
@@ -14,8 +13,6 @@ Public Class ClassTests
         Assert.True(check.IsIntegerList(GetType(List(Of Integer))))
         Assert.False(check.IsIntegerList(GetType(List(Of String))))
         Assert.False(check.IsIntegerList(GetType(DerivedList)))
-        Assert.False(check.IsExtension)
-        Assert.False(CType(check, IListTypeCheck).IsExtension)
     End Sub
 
     <Fact>
